@@ -286,9 +286,9 @@ Module ModGlobals
 
         'Find path of executing program
         AppDetail.Path = System.Reflection.Assembly.GetExecutingAssembly.Location
-        ' This keeps everything before the last backslash and drops the backslash itself, e.g.
-        ' C:\Tools\app.exe becomes C:\Tools; callers add "\" before file names.
-        AppDetail.Path = Left(AppDetail.Path, InStrRev(AppDetail.Path, "\") - 1)
+        ' This keeps everything before the last directory separator and drops the separator
+        ' itself, e.g. C:\Tools\app.exe becomes C:\Tools; callers add "\" before file names.
+        AppDetail.Path = Left(AppDetail.Path, InStrRev(AppDetail.Path, System.IO.Path.DirectorySeparatorChar) - 1)
         AppDetail.AppName = System.Reflection.Assembly.GetExecutingAssembly.FullName
 
         AppDetail.LegalCopyright = System.Diagnostics.FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly.Location).LegalCopyright
