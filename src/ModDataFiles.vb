@@ -180,10 +180,11 @@ ErrorHandler:
 		Next colSlopes
 		'OK, now have a colTypes of all units in database.
 		For	Each colItem In colTypes
-			iPtr = InStr(sTypeList, colItem)
+			' Only a whole space-delimited word matches, so kg is not found inside kgs.
+			iPtr = InStr(" " & sTypeList & " ", " " & colItem & " ")
 			If iPtr > 0 Then
-				' Cuts out the first occurrence of the unit's text, e.g. "kg lb" with units kg and
-				' lb leaves " ", which counts as all found.
+				' Cuts out the first whole-word occurrence of the unit, e.g. "kg lb" with units kg
+				' and lb leaves " ", which counts as all found.
 				sTypeList = Left(sTypeList, iPtr - 1) & Right(sTypeList, Len(sTypeList) - Len(colItem) - iPtr + 1)
 			End If
 		Next colItem

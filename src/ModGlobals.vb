@@ -241,6 +241,7 @@ Module ModGlobals
 
         Dim hPrevWindow As Integer
         Dim lRtn As Integer
+        Dim bFoundForm As Boolean
 
         Dim sAppName As String
 
@@ -265,13 +266,16 @@ Module ModGlobals
         If hPrevWindow = 0 Then
             ' another class name
             hPrevWindow = FindWindow(Nothing, sAppName)
+            bFoundForm = hPrevWindow <> 0
         End If
         If hPrevWindow = 0 Then
             'not running
             Exit Sub
         Else
             'program already running, activate other instance
-            hPrevWindow = GetWindow(hPrevWindow, GW_HWNDPREV)
+            ' The VB class names find the hidden main window, whose form is the window before
+            ' it; the title search finds the form itself.
+            If Not bFoundForm Then hPrevWindow = GetWindow(hPrevWindow, GW_HWNDPREV)
             lRtn = OpenIcon(hPrevWindow)
             lRtn = SetForegroundWindow(hPrevWindow)
         End If
@@ -390,6 +394,7 @@ prgEnd:
         Dim SearchIndex As Short
         Dim MaxIndex As Short
         Dim MinEdit As Short
+        Dim PassIndex As Short
 
         SearchIndex = 1
         ActiveFound = False
@@ -411,6 +416,7 @@ prgEnd:
 
         'Find the next textbox in the tab index
         Do Until ActiveFound
+            PassIndex = SearchIndex
 
             For Each cntrl In CurrentForm.Controls
 
@@ -449,6 +455,8 @@ prgEnd:
                     End If
                 End If
             Next cntrl
+            ' No control holds this tab index, so the search moves past the gap.
+            If SearchIndex = PassIndex Then SearchIndex = SearchIndex + 1
         Loop
 
     End Sub
@@ -475,9 +483,9 @@ prgEnd:
                 Do While oFocus(iMaxSize - iIncrement).Visible = False
                     iIncrement = iIncrement + 1
                 Loop
-                oFocus(iMaxSize - iIncrement).SetFocus()
+                oFocus(iMaxSize - iIncrement).Focus()
             Else
-                oFocus(Index).SetFocus()
+                oFocus(Index).Focus()
             End If
         ElseIf KeyCode = System.Windows.Forms.Keys.Down Then 'DOWN ARROW
             bStop = False
@@ -492,9 +500,9 @@ prgEnd:
                 Do While oFocus(iIncrement).Visible = False
                     iIncrement = iIncrement + 1
                 Loop
-                oFocus(iIncrement).SetFocus()
+                oFocus(iIncrement).Focus()
             Else
-                oFocus(Index).SetFocus()
+                oFocus(Index).Focus()
             End If
         End If
     End Sub

@@ -335,7 +335,7 @@ ErrorRoutine:
 		If IsNumeric(sProcs) And IsNumeric(sQty) And CDbl(sProcs) <> 0 And CDbl(sQty) <> 0 Then
 			Dim cProcs As Decimal
 			Dim cQty As Decimal
-			Dim cLimit As Short
+			Dim cLimit As Decimal
 			Dim iTier As Short
 			Dim iTiers As Short
 			Dim vSlopeValues As Array

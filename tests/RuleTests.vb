@@ -2,8 +2,8 @@ Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
-''' The rules the jobs rest on: the tier walk, rounding, input checks and the data files. Sample MSU
-''' Exhibit A has tiers from 1, 6, 51 and 201 MSUs at 2, 1.5, 1 and 0.5 VUs per MSU.
+''' The rules the jobs rest on: the tier walk, rounding, input checks, focus moves and the data
+''' files. Sample MSU Exhibit A has tiers from 1, 6, 51 and 201 MSUs at 2, 1.5, 1 and 0.5 VUs per MSU.
 ''' </summary>
 Public Class RuleTests
 
@@ -79,7 +79,7 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub DataFilesUnquoteNamesAndSkipRowsThatAreNotTiers()
+    Public Sub DataFilesUnquoteNamesSkipRowsThatAreNotTiersAndListWholeUnits()
         Dim sDir As String = NewFolder()
         Dim slopes As FieldInfo = GetType(ModDataFiles).GetField("colAllSlopes", BindingFlags.NonPublic Or BindingFlags.Static)
         Dim colShipped As Object
@@ -87,8 +87,8 @@ Public Class RuleTests
         Dim iTiers As Short
 
         LoadShippedData()
-        File.WriteAllText(Path.Combine(sDir, "vqcsname.dat"), "7, "" Quoted Exhibit "" ,""USR""" & vbLf & vbLf)
-        File.WriteAllText(Path.Combine(sDir, "vqcslope.dat"), "7,1,4,,3" & vbLf & "7,0,0,NOTE,99" & vbLf & vbLf & "7,5,,,1" & vbLf)
+        File.WriteAllText(Path.Combine(sDir, "vqcsname.dat"), "8,Short Units,US" & vbLf & "7, "" Quoted Exhibit "" ,""USR""" & vbLf & vbLf)
+        File.WriteAllText(Path.Combine(sDir, "vqcslope.dat"), "8,1,,,2" & vbLf & "7,1,4,,3" & vbLf & "7,0,0,NOTE,99" & vbLf & vbLf & "7,5,,,1" & vbLf)
         colShipped = slopes.GetValue(Nothing)
         Try
             slopes.SetValue(Nothing, New Collection)
@@ -100,6 +100,9 @@ Public Class RuleTests
             Assert.Equal(2, iTiers)
             Assert.Equal(5, vSlope(2, 1))
             Assert.Equal(1.0, vSlope(2, 2))
+            ' US is listed first and must not be taken for part of USR.
+            Assert.True(HaveUnitTypes("USR"))
+            Assert.False(HaveUnitTypes("USR PRC"))
         Finally
             slopes.SetValue(Nothing, colShipped)
             AppDetail.Path = ExeFolder()
@@ -117,6 +120,30 @@ Public Class RuleTests
         Assert.Equal(0, iTiers)
         Assert.Equal(0D, MSU2VU("10", "No Such Exhibit"))
         Assert.Throws(Of ArgumentException)(Function() GetSlopeUnitType("No Such Exhibit"))
+    End Sub
+
+    <Fact>
+    Public Sub FocusMovesPastTabOrderGapsAndHiddenBoxes()
+        Dim boxes() As TextBox = {New TextBox With {.TabIndex = 0}, New TextBox With {.TabIndex = 2}, New TextBox With {.TabIndex = 3, .Visible = False}}
+        Dim iIndex As Short = 0
+        Dim iKey As Short = Keys.Up
+
+        Using form As New Form
+            Dim search As New Threading.Thread(Sub() TabNextTextBox(form))
+
+            form.Controls.AddRange(boxes)
+            form.Show()
+            form.ActiveControl = boxes(0)
+            search.IsBackground = True
+            search.Start()
+            Assert.True(search.Join(10000), "TabNextTextBox did not return")
+            Assert.Same(boxes(1), form.ActiveControl)
+
+            ' Up from the first box wraps to the last visible one.
+            form.ActiveControl = boxes(0)
+            UpDownArrow(iIndex, iKey, boxes, 3)
+            Assert.Same(boxes(1), form.ActiveControl)
+        End Using
     End Sub
 
     <Fact>
