@@ -29,7 +29,7 @@ Friend Class frmAbout
         lblVersion.Text = "Version " & GetVersionInfo(GetExecutingAssembly.Location).FileMajorPart & "." & GetVersionInfo(GetExecutingAssembly.Location).FileMinorPart & "." & GetVersionInfo(GetExecutingAssembly.Location).FileBuildPart
         lblFileDescription.Text = GetVersionInfo(GetExecutingAssembly.Location).FileDescription
         lblTitle.Text = GetVersionInfo(GetExecutingAssembly.Location).ProductName
-        lblDisclaimer.Text = "This tool is for estimation only.  This tool is used to convert between capacity and Value Units.  Value Units are product specific. Value Units are acquired for one product and are not transferable to another product."
+        lblDisclaimer.Text = PRICEDISCLAIMER
 
         lblCopyright.Text = GetVersionInfo(GetExecutingAssembly.Location).LegalCopyright
         lblBeta.Text = "Beta " & AppDetail.Revision

@@ -364,11 +364,11 @@ Partial Friend Class frmQConverter
 		TargetWidth = lstslope.Width - 4
 		ScrollAdjustment = TargetWidth - 24
 		
-		ResizeColumn(lstslope, 0, -1)
-		ResizeColumn(lstslope, 1, -1)
-		ResizeColumn(lstslope, 2, -1)
-		ResizeColumn(lstslope, 3, -1)
-		ResizeColumn(lstslope, 4, -1)
+		ResizeColumn(lstslope, 0, LVSCW_AUTOSIZE)
+		ResizeColumn(lstslope, 1, LVSCW_AUTOSIZE)
+		ResizeColumn(lstslope, 2, LVSCW_AUTOSIZE)
+		ResizeColumn(lstslope, 3, LVSCW_AUTOSIZE)
+		ResizeColumn(lstslope, 4, LVSCW_AUTOSIZE)
 		
 		If lstslope.Items.Count < 9 Then
 			Adjustment = TargetWidth
@@ -405,12 +405,12 @@ Partial Friend Class frmQConverter
 	''' changes nothing.
 	''' </summary>
 	Public Sub ResizeColumn(ByRef lv As System.Windows.Forms.ListView, ByVal ColToAdjust As Integer, ByVal How As Integer)
-		If How = -1 Then
-			lv.Columns.Item(ColToAdjust).Width = -1
+		If How = LVSCW_AUTOSIZE Then
+			lv.Columns.Item(ColToAdjust).Width = LVSCW_AUTOSIZE
 		End If
 		
-		If How = -2 Then
-			lv.Columns.Item(ColToAdjust).Width = -2
+		If How = LVSCW_AUTOSIZE_USEHEADER Then
+			lv.Columns.Item(ColToAdjust).Width = LVSCW_AUTOSIZE_USEHEADER
 		End If
 	End Sub
 End Class

@@ -102,7 +102,7 @@ ErrHndlr:
 		' and including it. The help file is therefore looked up in the assembly's own folder. If
 		' the path had no backslash, InStrRev would return 0 and only the bare file name would be
 		' used.
-		System.Windows.Forms.Help.ShowHelp(Me, VB.Left(System.Reflection.Assembly.GetExecutingAssembly.Location, InStrRev(System.Reflection.Assembly.GetExecutingAssembly.Location, "\")) & "VUConvert.chm", System.Windows.Forms.HelpNavigator.TableOfContents)
+		System.Windows.Forms.Help.ShowHelp(Me, VB.Left(System.Reflection.Assembly.GetExecutingAssembly.Location, InStrRev(System.Reflection.Assembly.GetExecutingAssembly.Location, "\")) & HELPFILE, System.Windows.Forms.HelpNavigator.TableOfContents)
 		Exit Sub
 		
 ErrHndlr:
