@@ -137,7 +137,7 @@ Module ModGlobals
     Public Const PRICETYPEMSU As String = "MSU"
     Public Const PRICETYPEMSG As String = "MSG"
     Public Const PRICETYPEENG As String = "ENG"
-    Public gbCurrentPriceType As String
+    Public gsCurrentPriceType As String
 
     Public giNumberOfDecimals As Short
     Public gbPricingStatus As Boolean
@@ -466,14 +466,14 @@ prgEnd:
     ''' loop runs past the ends of oFocus.
     ''' </summary>
     Public Sub UpDownArrow(ByRef Index As Short, ByRef KeyCode As Short, ByRef oFocus As Object, ByRef iMaxSize As Short)
-        Dim oControl_Renamed As Object
+        Dim oControl As Object
         Dim bStop As Boolean
         Dim iIncrement As Short
         If KeyCode = System.Windows.Forms.Keys.Up Then 'UP ARROW
             bStop = False
             Do While Index <> 0 And Not bStop
-                oControl_Renamed = oFocus(Index - 1)
-                If oControl_Renamed.Visible = True Then bStop = True 'Good focus candidate found
+                oControl = oFocus(Index - 1)
+                If oControl.Visible = True Then bStop = True 'Good focus candidate found
                 Index = Index - 1
             Loop 'Search for next reasonable focus candidate
             ' With iMaxSize 15 and nothing visible above, the search checks 14, then 13, and so
@@ -490,8 +490,8 @@ prgEnd:
         ElseIf KeyCode = System.Windows.Forms.Keys.Down Then 'DOWN ARROW
             bStop = False
             Do While Index <> iMaxSize - 1 And Not bStop
-                oControl_Renamed = oFocus(Index + 1)
-                If oControl_Renamed.Visible = True Then bStop = True 'Good focus candidate found
+                oControl = oFocus(Index + 1)
+                If oControl.Visible = True Then bStop = True 'Good focus candidate found
                 Index = Index + 1
             Loop 'Search for next reasonable focus candidate
             ' Wrapping down searches from index 0 upward for the first visible control.

@@ -69,18 +69,18 @@ Partial Friend Class frmQConverter
 	''' either failure both outputs show ERR and no calculation runs. The conversion type comes from
 	''' cboConversionType, so one routine serves every measure.
 	''' </summary>
-	Private Sub XXXandXXXtoVU_XXXAsinput(ByRef txtXXX1_Input As System.Windows.Forms.TextBox, ByRef txtXXX2_Input As System.Windows.Forms.TextBox, ByRef txtVU_Output As System.Windows.Forms.Label, ByRef txtXXX_Output As System.Windows.Forms.Label)
+	Private Sub XXXandXXXtoVU_XXXAsinput(ByRef txtXXX1_Input As System.Windows.Forms.TextBox, ByRef txtXXX2_Input As System.Windows.Forms.TextBox, ByRef lblVU_Output As System.Windows.Forms.Label, ByRef lblXXX_Output As System.Windows.Forms.Label)
 		If integerCheck(txtXXX1_Input, "", "", True) = True Then
 			If integerCheck(txtXXX2_Input, "", "0", True) = True Then
-				calcMSUPlusMSUToVUandMSU(txtXXX1_Input, txtXXX2_Input, txtVU_Output, txtXXX_Output)
+				calcMSUPlusMSUToVUandMSU(txtXXX1_Input, txtXXX2_Input, lblVU_Output, lblXXX_Output)
 			Else
-				txtVU_Output.Text = "ERR"
-				txtXXX_Output.Text = "ERR"
+				lblVU_Output.Text = "ERR"
+				lblXXX_Output.Text = "ERR"
 				txtXXX2_Input.Focus()
 			End If
 		Else
-			txtVU_Output.Text = "ERR"
-			txtXXX_Output.Text = "ERR"
+			lblVU_Output.Text = "ERR"
+			lblXXX_Output.Text = "ERR"
 			txtXXX1_Input.Focus()
 		End If
 	End Sub
@@ -237,18 +237,18 @@ Partial Friend Class frmQConverter
 	''' <summary>
 	''' Same order as the routine above: the capacity box is checked first, then the VU box.
 	''' </summary>
-	Private Sub XXXandVUtoVU_XXXAsinput(ByRef txtXXX_Input As System.Windows.Forms.TextBox, ByRef txtVU_Input As System.Windows.Forms.TextBox, ByRef txtVU_Output As System.Windows.Forms.Label, ByRef txtXXX_Output As System.Windows.Forms.Label)
+	Private Sub XXXandVUtoVU_XXXAsinput(ByRef txtXXX_Input As System.Windows.Forms.TextBox, ByRef txtVU_Input As System.Windows.Forms.TextBox, ByRef lblVU_Output As System.Windows.Forms.Label, ByRef lblXXX_Output As System.Windows.Forms.Label)
 		If integerCheck(txtXXX_Input, "", "", True) = True Then
 			If integerCheck(txtVU_Input, "", "0", True) = True Then
-				calcVUPlusMSUToVUandMSU(txtXXX_Input, txtVU_Input, txtVU_Output, txtXXX_Output)
+				calcVUPlusMSUToVUandMSU(txtXXX_Input, txtVU_Input, lblVU_Output, lblXXX_Output)
 			Else
-				txtVU_Output.Text = "ERR"
-				txtXXX_Output.Text = "ERR"
+				lblVU_Output.Text = "ERR"
+				lblXXX_Output.Text = "ERR"
 				txtVU_Input.Focus()
 			End If
 		Else
-			txtVU_Output.Text = "ERR"
-			txtXXX_Output.Text = "ERR"
+			lblVU_Output.Text = "ERR"
+			lblXXX_Output.Text = "ERR"
 			txtXXX_Input.Focus()
 		End If
 	End Sub
@@ -257,7 +257,7 @@ Partial Friend Class frmQConverter
 	''' Writes the extra VUs needed and the capacity those VUs reach. When the capacity input is
 	''' zero nothing is recombined, so the VU output is 0.
 	''' </summary>
-	Public Sub calcVUPlusMSUToVUandMSU(ByRef txtXXX_Input As System.Windows.Forms.TextBox, ByRef txtVU_Input As System.Windows.Forms.TextBox, ByRef txtVU_Output As System.Windows.Forms.Label, ByRef txtXXX_Output As System.Windows.Forms.Label)
+	Public Sub calcVUPlusMSUToVUandMSU(ByRef txtXXX_Input As System.Windows.Forms.TextBox, ByRef txtVU_Input As System.Windows.Forms.TextBox, ByRef lblVU_Output As System.Windows.Forms.Label, ByRef lblXXX_Output As System.Windows.Forms.Label)
 		'How does this Work?
 		' The program answers two questions.
 		'How would I combine these VUs to represent a MSU?
@@ -281,7 +281,7 @@ Partial Friend Class frmQConverter
 		
 		' Int drops the fraction, so the VU input counts only for whole capacity units. Int rounds
 		' toward negative infinity, so 4.8 becomes 4 and -4.2 becomes -5.
-		OriginalVUToMSU = Int(vu2msu(txtVU_Input.Text, cboConversionType.Text, "0"))
+		OriginalVUToMSU = Int(VU2MSU(txtVU_Input.Text, cboConversionType.Text, "0"))
 		VUOriginalInput = CInt(txtVU_Input.Text)
 		CombinedMSU = OriginalVUToMSU + XXXAdditionalInput
 		
@@ -299,13 +299,13 @@ Partial Friend Class frmQConverter
 		
 		' The output is the difference from the VU input, so it is negative when the combined VU
 		' is below that input.
-		txtVU_Output.Text = CStr(VUOriginalInput - CInt(txtVU_Input.Text))
+		lblVU_Output.Text = CStr(VUOriginalInput - CInt(txtVU_Input.Text))
 		
-		' A zero or negative total shows 0 capacity without calling vu2msu.
+		' A zero or negative total shows 0 capacity without calling VU2MSU.
 		If VUOriginalInput > 0 Then
-			txtXXX_Output.Text = CStr(Int(vu2msu(CStr(VUOriginalInput), cboConversionType.Text, "0")))
+			lblXXX_Output.Text = CStr(Int(VU2MSU(CStr(VUOriginalInput), cboConversionType.Text, "0")))
 		Else
-			txtXXX_Output.Text = CStr(0)
+			lblXXX_Output.Text = CStr(0)
 		End If
 		
 	End Sub
@@ -314,7 +314,7 @@ Partial Friend Class frmQConverter
 	''' return text CInt accepts or an exception is thrown. MSUDeltaAsVU receives the second input
 	''' before the first.
 	''' </summary>
-	Public Sub calcMSUPlusMSUToVUandMSU(ByRef txtXXX1_Input As System.Windows.Forms.TextBox, ByRef txtXXX2_Input As System.Windows.Forms.TextBox, ByRef txtVU_Output As System.Windows.Forms.Label, ByRef txtXXX_Output As System.Windows.Forms.Label)
+	Public Sub calcMSUPlusMSUToVUandMSU(ByRef txtXXX1_Input As System.Windows.Forms.TextBox, ByRef txtXXX2_Input As System.Windows.Forms.TextBox, ByRef lblVU_Output As System.Windows.Forms.Label, ByRef lblXXX_Output As System.Windows.Forms.Label)
 		'----- VARIABLES -----
 		' Int => Integer value
 		' Dbl => Double/refineable value
@@ -328,8 +328,8 @@ Partial Friend Class frmQConverter
 		Dim Dbl_2 As Object
 		Dim Dbl_C As Double
 		
-		txtVU_Output.Text = MSUDeltaAsVU(txtXXX2_Input.Text, txtXXX1_Input.Text, cboConversionType.Text)
-		Int_Delta = CInt(txtVU_Output.Text)
+		lblVU_Output.Text = MSUDeltaAsVU(txtXXX2_Input.Text, txtXXX1_Input.Text, cboConversionType.Text)
+		Int_Delta = CInt(lblVU_Output.Text)
 		Dbl_2 = MSU2VU(txtXXX2_Input.Text, cboConversionType.Text)
 		' Rounds the second input's VUs up to a whole number before the delta is added, so 7.2
 		' becomes 8.
@@ -337,8 +337,8 @@ Partial Friend Class frmQConverter
 			Dbl_2 = Int(CDbl(Dbl_2)) + 1
 		End If
 		' Int keeps only the whole capacity units of the total VUs.
-		Dbl_C = Int(vu2msu(CStr(Dbl_2 + Int_Delta), cboConversionType.Text, "0"))
-		txtXXX_Output.Text = CStr(Dbl_C)
+		Dbl_C = Int(VU2MSU(CStr(Dbl_2 + Int_Delta), cboConversionType.Text, "0"))
+		lblXXX_Output.Text = CStr(Dbl_C)
 	End Sub
 	
 	

@@ -5,10 +5,10 @@ Partial Friend Class frmQConverter
     Inherits System.Windows.Forms.Form
     ''' <summary>
     ''' Shows the frame for the chosen unit type, carries the entered values over from the frame of
-    ''' the previous type held in gbCurrentPriceType, and recalculates the results. sConversionType
+    ''' the previous type held in gsCurrentPriceType, and recalculates the results. sConversionType
     ''' is ByRef, so outside the SELECTSLOPENAME case the caller's variable is overwritten with the
     ''' result of GetSlopeUnitType. If that result matches none of the Case labels, all four frames
-    ''' stay hidden and gbCurrentPriceType is left unchanged.
+    ''' stay hidden and gsCurrentPriceType is left unchanged.
     ''' </summary>
     Private Sub SetValues(ByRef sConversionType As String)
         ' All frames are hidden first so that at most one is visible after the Select. The Visible
@@ -90,10 +90,10 @@ Partial Friend Class frmQConverter
 
             ' This is the placeholder selection. The MSU frame is shown with its input boxes
             ' disabled and every result label reset to "0". No TextChanged handler is invoked, so
-            ' nothing is recalculated until a real type is chosen. gbCurrentPriceType becomes
+            ' nothing is recalculated until a real type is chosen. gsCurrentPriceType becomes
             ' "MSU", so the next switch carries values out of the MSU boxes.
             Case SELECTSLOPENAME
-                If gbCurrentPriceType = "MSG" Then
+                If gsCurrentPriceType = "MSG" Then
                     txtMSUtoVU_MSU.Text = txtMSGtoVU_MSG.Text
                     txtVUtoMSU_VU.Text = txtVUtoMSG_VU.Text
                     txtVUandMSUtoMSU_VUinput.Text = txtVUandMSGtoMSG_VUinput.Text
@@ -102,7 +102,7 @@ Partial Friend Class frmQConverter
                     txtMSUandMSUtoVU_MSUInput2.Text = txtMSGandMSGtoVU_MSGInput2.Text
                     txtMSUInputToVUandMSU.Text = txtMSGInputToVUandMSG.Text
                     txtVUInputToVUandMSU.Text = txtVUInputToVUandMSG.Text
-                ElseIf gbCurrentPriceType = "ENG" Then
+                ElseIf gsCurrentPriceType = "ENG" Then
                     txtMSUtoVU_MSU.Text = txtENGtoVU_ENG.Text
                     txtVUtoMSU_VU.Text = txtVUtoENG_VU.Text
                     txtVUandMSUtoMSU_VUinput.Text = txtVUandENGtoENG_VUinput.Text
@@ -111,7 +111,7 @@ Partial Friend Class frmQConverter
                     txtMSUandMSUtoVU_MSUInput2.Text = txtENGandENGtoVU_ENGInput2.Text
                     txtMSUInputToVUandMSU.Text = txtENGInputToVUandENG.Text
                     txtVUInputToVUandMSU.Text = txtVUInputToVUandENG.Text
-                ElseIf gbCurrentPriceType = "USR" Then
+                ElseIf gsCurrentPriceType = "USR" Then
                     txtMSUtoVU_MSU.Text = txtUSRtoVU_USR.Text
                     txtVUtoMSU_VU.Text = txtVUtoUSR_VU.Text
                     txtVUandMSUtoMSU_VUinput.Text = txtVUandUSRtoUSR_VUinput.Text
@@ -146,11 +146,11 @@ Partial Friend Class frmQConverter
                 FraMSG.Visible = False
                 fraENG.Visible = False
                 fraUser.Visible = False
-                gbCurrentPriceType = "MSU"
+                gsCurrentPriceType = "MSU"
             Case "MSU"
-                ' Values are copied only from the previous type's boxes. When gbCurrentPriceType
+                ' Values are copied only from the previous type's boxes. When gsCurrentPriceType
                 ' is already "MSU", no branch matches and the MSU boxes keep their own values.
-                If gbCurrentPriceType = "MSG" Then
+                If gsCurrentPriceType = "MSG" Then
 
 
                     txtMSUtoVU_MSU.Text = txtMSGtoVU_MSG.Text
@@ -161,7 +161,7 @@ Partial Friend Class frmQConverter
                     txtMSUandMSUtoVU_MSUInput2.Text = txtMSGandMSGtoVU_MSGInput2.Text
                     txtMSUInputToVUandMSU.Text = txtMSGInputToVUandMSG.Text
                     txtVUInputToVUandMSU.Text = txtVUInputToVUandMSG.Text
-                ElseIf gbCurrentPriceType = "ENG" Then
+                ElseIf gsCurrentPriceType = "ENG" Then
                     txtMSUtoVU_MSU.Text = txtENGtoVU_ENG.Text
                     txtVUtoMSU_VU.Text = txtVUtoENG_VU.Text
                     txtVUandMSUtoMSU_VUinput.Text = txtVUandENGtoENG_VUinput.Text
@@ -170,7 +170,7 @@ Partial Friend Class frmQConverter
                     txtMSUandMSUtoVU_MSUInput2.Text = txtENGandENGtoVU_ENGInput2.Text
                     txtMSUInputToVUandMSU.Text = txtENGInputToVUandENG.Text
                     txtVUInputToVUandMSU.Text = txtVUInputToVUandENG.Text
-                ElseIf gbCurrentPriceType = "USR" Then
+                ElseIf gsCurrentPriceType = "USR" Then
                     txtMSUtoVU_MSU.Text = txtUSRtoVU_USR.Text
                     txtVUtoMSU_VU.Text = txtVUtoUSR_VU.Text
                     txtVUandMSUtoMSU_VUinput.Text = txtVUandUSRtoUSR_VUinput.Text
@@ -205,12 +205,12 @@ Partial Friend Class frmQConverter
                 fraENG.Visible = False
                 fraUser.Visible = False
                 ' This must stay the last step of each case, because the carry-over branches above
-                ' read gbCurrentPriceType as the type being switched away from.
-                gbCurrentPriceType = "MSU"
+                ' read gsCurrentPriceType as the type being switched away from.
+                gsCurrentPriceType = "MSU"
             Case "MSG"
                 ' This covers switching from MSU, ENG or USR. Reselecting "MSG" copies nothing,
                 ' and the handlers below still recalculate from the MSG boxes as they stand.
-                If gbCurrentPriceType = "MSU" Then
+                If gsCurrentPriceType = "MSU" Then
 
                     txtMSGtoVU_MSG.Text = txtMSUtoVU_MSU.Text
                     txtVUtoMSG_VU.Text = txtVUtoMSU_VU.Text
@@ -220,7 +220,7 @@ Partial Friend Class frmQConverter
                     txtMSGandMSGtoVU_MSGInput2.Text = txtMSUandMSUtoVU_MSUInput2.Text
                     txtMSGInputToVUandMSG.Text = txtMSUInputToVUandMSU.Text
                     txtVUInputToVUandMSG.Text = txtVUInputToVUandMSU.Text
-                ElseIf gbCurrentPriceType = "ENG" Then
+                ElseIf gsCurrentPriceType = "ENG" Then
                     txtMSGtoVU_MSG.Text = txtENGtoVU_ENG.Text
                     txtVUtoMSG_VU.Text = txtVUtoENG_VU.Text
                     txtVUandMSGtoMSG_VUinput.Text = txtVUandENGtoENG_VUinput.Text
@@ -229,7 +229,7 @@ Partial Friend Class frmQConverter
                     txtMSGandMSGtoVU_MSGInput2.Text = txtENGandENGtoVU_ENGInput2.Text
                     txtMSGInputToVUandMSG.Text = txtENGInputToVUandENG.Text
                     txtVUInputToVUandMSG.Text = txtVUInputToVUandENG.Text
-                ElseIf gbCurrentPriceType = "USR" Then
+                ElseIf gsCurrentPriceType = "USR" Then
                     txtMSGtoVU_MSG.Text = txtUSRtoVU_USR.Text
                     txtVUtoMSG_VU.Text = txtVUtoUSR_VU.Text
                     txtVUandMSGtoMSG_VUinput.Text = txtVUandUSRtoUSR_VUinput.Text
@@ -259,11 +259,11 @@ Partial Friend Class frmQConverter
                 fraMSU.Visible = False
                 fraENG.Visible = False
                 fraUser.Visible = False
-                gbCurrentPriceType = "MSG"
+                gsCurrentPriceType = "MSG"
             Case "USR"
                 ' The same three-way carry-over applies here, with the branches checked in a
                 ' different order: MSU, ENG, then MSG.
-                If gbCurrentPriceType = "MSU" Then
+                If gsCurrentPriceType = "MSU" Then
 
                     txtUSRtoVU_USR.Text = txtMSUtoVU_MSU.Text
                     txtVUtoUSR_VU.Text = txtVUtoMSU_VU.Text
@@ -274,7 +274,7 @@ Partial Friend Class frmQConverter
                     txtUSRInputToVUandUSR.Text = txtMSUInputToVUandMSU.Text
                     txtVUInputToVUandUSR.Text = txtVUInputToVUandMSU.Text
 
-                ElseIf gbCurrentPriceType = "ENG" Then
+                ElseIf gsCurrentPriceType = "ENG" Then
                     txtUSRtoVU_USR.Text = txtENGtoVU_ENG.Text
                     txtVUtoUSR_VU.Text = txtVUtoENG_VU.Text
                     txtVUandUSRtoUSR_VUinput.Text = txtVUandENGtoENG_VUinput.Text
@@ -283,7 +283,7 @@ Partial Friend Class frmQConverter
                     txtUSRandUSRtoVU_USRInput2.Text = txtENGandENGtoVU_ENGInput2.Text
                     txtUSRInputToVUandUSR.Text = txtENGInputToVUandENG.Text
                     txtVUInputToVUandUSR.Text = txtVUInputToVUandENG.Text
-                ElseIf gbCurrentPriceType = "MSG" Then
+                ElseIf gsCurrentPriceType = "MSG" Then
                     txtUSRtoVU_USR.Text = txtMSGtoVU_MSG.Text
                     txtVUtoUSR_VU.Text = txtVUtoMSG_VU.Text
                     txtVUandUSRtoUSR_VUinput.Text = txtVUandMSGtoMSG_VUinput.Text
@@ -312,12 +312,12 @@ Partial Friend Class frmQConverter
                 fraMSU.Visible = False
                 fraENG.Visible = False
                 FraMSG.Visible = False
-                gbCurrentPriceType = "USR"
+                gsCurrentPriceType = "USR"
             Case "ENG"
                 ' Each frame's boxes line up one-to-one by position across the types, so every
                 ' copy maps the same eight slots. A box added to one frame needs a matching line
                 ' in every carry-over branch and a matching handler call.
-                If gbCurrentPriceType = "MSU" Then
+                If gsCurrentPriceType = "MSU" Then
                     txtENGtoVU_ENG.Text = txtMSUtoVU_MSU.Text
                     txtVUtoENG_VU.Text = txtVUtoMSU_VU.Text
                     txtVUandENGtoENG_VUinput.Text = txtVUandMSUtoMSU_VUinput.Text
@@ -326,7 +326,7 @@ Partial Friend Class frmQConverter
                     txtENGandENGtoVU_ENGInput2.Text = txtMSUandMSUtoVU_MSUInput2.Text
                     txtENGInputToVUandENG.Text = txtMSUInputToVUandMSU.Text
                     txtVUInputToVUandENG.Text = txtVUInputToVUandMSU.Text
-                ElseIf gbCurrentPriceType = "MSG" Then
+                ElseIf gsCurrentPriceType = "MSG" Then
                     txtENGtoVU_ENG.Text = txtMSGtoVU_MSG.Text
                     txtVUtoENG_VU.Text = txtVUtoMSG_VU.Text
                     txtVUandENGtoENG_VUinput.Text = txtVUandMSGtoMSG_VUinput.Text
@@ -335,7 +335,7 @@ Partial Friend Class frmQConverter
                     txtENGandENGtoVU_ENGInput2.Text = txtMSGandMSGtoVU_MSGInput2.Text
                     txtENGInputToVUandENG.Text = txtMSGInputToVUandMSG.Text
                     txtVUInputToVUandENG.Text = txtVUInputToVUandMSG.Text
-                ElseIf gbCurrentPriceType = "USR" Then
+                ElseIf gsCurrentPriceType = "USR" Then
                     txtENGtoVU_ENG.Text = txtUSRtoVU_USR.Text
                     txtVUtoENG_VU.Text = txtVUtoUSR_VU.Text
                     txtVUandENGtoENG_VUinput.Text = txtVUandUSRtoUSR_VUinput.Text
@@ -366,7 +366,7 @@ Partial Friend Class frmQConverter
                 FraMSG.Visible = False
                 fraMSU.Visible = False
                 fraUser.Visible = False
-                gbCurrentPriceType = "ENG"
+                gsCurrentPriceType = "ENG"
         End Select
     End Sub
 
