@@ -221,10 +221,7 @@ Module ModGlobals
     Public Function ErrorMsg(ByRef sNumber As String, ByRef sDesc As String, ByRef sCaller As String, Optional ByRef sOther As String = "") As String
 
         'Add on to the error string, if there is one
-        Dim nonError As String
         Dim sMsg As String
-
-        nonError = sNumber
 
         If sOther <> "" Then sMsg = sOther Else sMsg = "An error has occurred; contact technical support."
         sMsg = sMsg & vbCrLf & vbCrLf & "Location:  " & sCaller & _
@@ -233,7 +230,7 @@ Module ModGlobals
 
         MsgBox(sMsg, , "Value Unit Pricer Error!")
 
-        ErrorMsg = nonError
+        ErrorMsg = sNumber
 
     End Function
 
@@ -285,7 +282,6 @@ Module ModGlobals
     Sub Main()
 
         Dim formAbout As frmAbout
-        Dim sApp As String
         Dim formWork As frmQConverter
 
         'Find path of executing program
@@ -376,7 +372,7 @@ prgEnd:
                    0, "Value Unit Converter")
         Else
             'An error has occurred
-            sApp = ErrorMsg(CStr(Err.Number), Err.Description, "ModGlobals.Main")
+            Call ErrorMsg(CStr(Err.Number), Err.Description, "ModGlobals.Main")
             End
         End If
 

@@ -293,7 +293,7 @@ ErrorRoutine:
 		cAnnCharge = CDbl(sCharge) * (100 - CDbl(sDiscount)) / 100
 		cAnnCharge = (cAnnCharge * cMonths) / giBaseAccountingPeriod
 		
-		cCharge = System.Math.Round(CDec(cAnnCharge), giNumberOfDecimals)
+		cCharge = System.Math.Round(cAnnCharge, giNumberOfDecimals)
 		' This rounds up at giNumberOfDecimals. A charge of 100 with no discount for 1 month of a
 		' 12-month period is 8.3333..., which becomes 8.34.
 		If cCharge < cAnnCharge Then cCharge = cCharge + (10 ^ (-1 * giNumberOfDecimals))

@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports System.Data.OleDb
 Imports System.Diagnostics.FileVersionInfo
 Imports System.Reflection.Assembly
 

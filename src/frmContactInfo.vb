@@ -1,9 +1,6 @@
 Partial Friend Class frmContactInfo
     Inherits System.Windows.Forms.Form
 
-#Region "VB6 code"
-#End Region
-
     ''' <summary>
     ''' Shared default instance reached through DefInstance.
     ''' </summary>

@@ -1,15 +1,9 @@
 Option Strict Off
 Option Explicit On
 Imports VB = Microsoft.VisualBasic
-Imports System.Drawing.Printing
 Partial Friend Class frmQConverter
 	Inherits System.Windows.Forms.Form
 	
-#Region "VB6 code"
-#End Region
-
-#Region " Code for Check  Change Information "
-#End Region 
 	
 	
 	
@@ -305,7 +299,7 @@ Partial Friend Class frmQConverter
 		If VUOriginalInput > 0 Then
 			lblXXX_Output.Text = CStr(Int(VU2MSU(CStr(VUOriginalInput), cboConversionType.Text, "0")))
 		Else
-			lblXXX_Output.Text = CStr(0)
+			lblXXX_Output.Text = "0"
 		End If
 		
 	End Sub

@@ -3,7 +3,7 @@ Partial Friend Class frmQConverter
 
     Private Sub cboConversionType_SelectedIndexChanged(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles cboConversionType.SelectedIndexChanged
         Dim NumOfTiers As Short
-        Dim TierItem As New ListViewItem
+        Dim TierItem As ListViewItem
         Dim J As Short
         Dim SlopeValues As Array
         On Error GoTo ErrorHandler

@@ -182,7 +182,7 @@ ErrHndlr:
 	''' </summary>
 	Private Function XXXtoVU(ByRef txtValue As System.Windows.Forms.TextBox) As String
 		Dim DataValue As Decimal
-		Dim rc, sVU, sSlopeType, sValue As String
+		Dim sSlopeType, sValue As String
 		If integerCheck(txtValue, "", "0", True) = True Then
 			sValue = txtValue.Text
 			sSlopeType = cboConversionType.Text
@@ -192,11 +192,9 @@ ErrHndlr:
 			' stays 12. Int floors, so -2.5 gives -3 + 1 = -2, which makes this a ceiling for
 			' negative values too.
 			If DataValue - Int(DataValue) > 0 Then DataValue = Int(DataValue) + 1
-			sVU = CStr(DataValue)
-			XXXtoVU = sVU
+			XXXtoVU = CStr(DataValue)
 		Else
-			rc = "ERR"
-			XXXtoVU = rc
+			XXXtoVU = "ERR"
 
 		End If
 
@@ -253,7 +251,7 @@ ErrHndlr:
 	''' </summary>
 	Private Function VUtoXXX(ByRef txtValue As System.Windows.Forms.TextBox) As String
 
-		Dim sMSUValue, sVUValue, sSlopeType, rc As String
+		Dim sMSUValue, sVUValue, sSlopeType As String
 		Dim DataValue As Decimal
 
 		If integerCheck(txtValue, "", "0", True) = True Then
@@ -264,12 +262,9 @@ ErrHndlr:
 
 			' Int floors the result, so 12.9 shows as 12. This is the opposite direction to the VU
 			' results in XXXtoVU, which round up.
-			rc = CStr(Int(DataValue))
-			VUtoXXX = rc
+			VUtoXXX = CStr(Int(DataValue))
 		Else
-			rc = "ERR"
-
-			VUtoXXX = rc
+			VUtoXXX = "ERR"
 		End If
 
 
@@ -325,7 +320,6 @@ ErrHndlr:
 	''' invalid, focus moves to the partner.
 	''' </summary>
 	Private Function VUandXXXtoXXX_VUinput(ByRef txtVU_Input As System.Windows.Forms.TextBox, ByRef txtXXX_Input As System.Windows.Forms.TextBox) As String
-		Dim rc As String
 		Dim sVUValue As String
 		Dim sMSUValue As String
 		Dim sSlopeType As String
@@ -336,18 +330,15 @@ ErrHndlr:
 				sSlopeType = cboConversionType.Text
 				' The MSU routine serves the MSG, ENG and USR rows as well. Only the boxes and
 				' labels passed in differ between rows.
-				rc = MSUFromMSUPlusVU(sMSUValue, sVUValue, sSlopeType)
-				VUandXXXtoXXX_VUinput = rc
+				VUandXXXtoXXX_VUinput = MSUFromMSUPlusVU(sMSUValue, sVUValue, sSlopeType)
 			Else
-				rc = "ERR"
 				txtXXX_Input.Focus()
-				VUandXXXtoXXX_VUinput = rc
+				VUandXXXtoXXX_VUinput = "ERR"
 				Exit Function
 			End If
 		Else
-			rc = "ERR"
 			txtVU_Input.Focus()
-			VUandXXXtoXXX_VUinput = rc
+			VUandXXXtoXXX_VUinput = "ERR"
 			Exit Function
 		End If
 	End Function
@@ -402,7 +393,6 @@ ErrHndlr:
 	''' changed.
 	''' </summary>
 	Private Function VUandXXXtoXXX_XXXinput(ByRef txtVU_Input As System.Windows.Forms.TextBox, ByRef txtXXX_Input As System.Windows.Forms.TextBox) As String
-		Dim rc As String
 		Dim sVUValue As String
 		Dim sMSUValue As String
 		Dim sSlopeType As String
@@ -413,18 +403,15 @@ ErrHndlr:
 				sMSUValue = txtXXX_Input.Text
 				sVUValue = txtVU_Input.Text
 				sSlopeType = cboConversionType.Text
-				rc = MSUFromMSUPlusVU(sMSUValue, sVUValue, sSlopeType)
-				VUandXXXtoXXX_XXXinput = rc
+				VUandXXXtoXXX_XXXinput = MSUFromMSUPlusVU(sMSUValue, sVUValue, sSlopeType)
 			Else
-				rc = "ERR"
 				txtVU_Input.Focus()
-				VUandXXXtoXXX_XXXinput = rc
+				VUandXXXtoXXX_XXXinput = "ERR"
 				Exit Function
 			End If
 		Else
-			rc = "ERR"
 			txtXXX_Input.Focus()
-			VUandXXXtoXXX_XXXinput = rc
+			VUandXXXtoXXX_XXXinput = "ERR"
 			Exit Function
 		End If
 	End Function
