@@ -271,8 +271,6 @@ ErrorRoutine:
         Exit Function
 ErrorRoutine:
         Call ErrorMsg(CStr(Err.Number), Err.Description, "ModMath.integerCheck", "")
-        ' Errors are reported and execution resumes at the next statement rather than leaving the
-        ' function.
         Resume Next
     End Function
 	Function sAdjustedCharge(ByRef sCharge As String, ByRef sDiscount As String, Optional ByRef sRenewMonths As String = "") As String

@@ -14,7 +14,7 @@ Friend Class clsTier
 
     ''' <summary>
     ''' Only stores the values; nothing checks that lMin is at most lMax, so callers must pass them
-    ''' in order. The ByRef arguments are read here but never changed.
+    ''' in order.
     ''' </summary>
     Public Sub Define(ByRef lMin As Integer, ByRef lMax As Integer, ByRef dSlope As Double)
 
@@ -45,7 +45,6 @@ Friend Class clsTier
 
     Public Property Units() As String
         Get
-            ' Returns Nothing until Units is first assigned.
             Units = LocsUnits
         End Get
         Set(ByVal u As String)

@@ -317,8 +317,6 @@ Partial Friend Class frmQConverter
 		' _C  => Combined variable
 		' _Delta => Change in value
 		Dim Int_Delta As Integer
-		' Declared Object, so the arithmetic on it below is resolved at run time under Option
-		' Strict Off.
 		Dim Dbl_2 As Object
 		Dim Dbl_C As Double
 		

@@ -50,7 +50,6 @@ Partial Friend Class frmQConverter
         Exit Sub
 ErrorHandler:
         Call ErrorMsg(Err.Number.ToString, Err.Description, "frmQconverter.cboConversionType_Click", "")
-        ' After an error, execution resumes at the statement after the one that failed.
         Resume Next
     End Sub
 

@@ -28,8 +28,6 @@ Partial Friend Class frmQConverter
 		Call cboConversionType.Items.Add(SELECTSLOPENAME)
 		
 		For Each qSlopeType In col
-			' Option Strict is Off, so each collection item is converted to String late-bound
-			' here.
 			SlopeType = qSlopeType
 			cboConversionType.Items.Add(SlopeType)
 		Next qSlopeType
@@ -40,7 +38,6 @@ Partial Friend Class frmQConverter
 				' displayed text below.
 				holdSlope = findSlope(gLICSWO, gLICEE)
 				' Walks the list from the last entry to the first and selects each one in turn.
-				' The loop counter is a Short, so it assumes the list holds at most 32767 entries.
 				For i = cboConversionType.Items.Count To 1 Step -1
 					cboConversionType.SelectedIndex = i - 1
 					If holdSlope = cboConversionType.Text Then
